@@ -31,7 +31,6 @@ Public Class Form1
         Dim taille1 = Valuee.Value
         Dim lettre1
         Dim motlettre1
-        Dim resultat1
         Dim i1
         Randomize()
         motlettre1 = ""
@@ -41,8 +40,7 @@ Public Class Form1
             lettre1 = SecureIndex(conta_lettre1) + 1
             motlettre1 = motlettre1 & Mid(letter1, lettre1, 1)
         Next i1
-        resultat1 = motlettre1
-        Return resultat1
+        Return motlettre1
 
     End Function
 
@@ -52,7 +50,6 @@ Public Class Form1
         Dim taille2 = Valuee.Value
         Dim lettre2
         Dim motlettre2
-        Dim resultat2
         Dim i2
         Randomize()
         motlettre2 = ""
@@ -60,8 +57,7 @@ Public Class Form1
             lettre2 = SecureIndex(conta_lettre2) + 1
             motlettre2 = motlettre2 & Mid(letter2, lettre2, 1)
         Next i2
-        resultat2 = motlettre2
-        Return resultat2
+        Return motlettre2
     End Function
 
     Function makepw3()
@@ -70,7 +66,6 @@ Public Class Form1
         Dim taille3 = Valuee.Value
         Dim lettre3
         Dim motlettre3
-        Dim resultat3
         Dim i3
         Randomize()
         motlettre3 = ""
@@ -78,8 +73,7 @@ Public Class Form1
             lettre3 = SecureIndex(conta_lettre3) + 1
             motlettre3 = motlettre3 & Mid(letter3, lettre3, 1)
         Next i3
-        resultat3 = motlettre3
-        Return resultat3
+        Return motlettre3
     End Function
 
     Function makepw4()
@@ -88,7 +82,6 @@ Public Class Form1
         Dim taille4 = Valuee.Value
         Dim lettre4
         Dim motlettre4
-        Dim resultat4
         Dim i4
         Randomize()
         motlettre4 = ""
@@ -96,8 +89,7 @@ Public Class Form1
             lettre4 = SecureIndex(conta_lettre4) + 1
             motlettre4 = motlettre4 & Mid(letter4, lettre4, 1)
         Next i4
-        resultat4 = motlettre4
-        Return resultat4
+        Return motlettre4
     End Function
 
     Function makepw5()
@@ -106,7 +98,6 @@ Public Class Form1
         Dim taille5 = Valuee.Value
         Dim lettre5
         Dim motlettre5
-        Dim resultat5
         Dim i5
         Randomize()
         motlettre5 = ""
@@ -114,8 +105,7 @@ Public Class Form1
             lettre5 = SecureIndex(conta_lettre5) + 1
             motlettre5 = motlettre5 & Mid(letter5, lettre5, 1)
         Next i5
-        resultat5 = motlettre5
-        Return resultat5
+        Return motlettre5
     End Function
 
     Function makepw6()
@@ -124,7 +114,6 @@ Public Class Form1
         Dim taille6 = Valuee.Value
         Dim lettre6
         Dim motlettre6
-        Dim resultat6
         Dim i6
         Randomize()
         motlettre6 = ""
@@ -132,8 +121,7 @@ Public Class Form1
             lettre6 = SecureIndex(conta_lettre6) + 1
             motlettre6 = motlettre6 & Mid(letter6, lettre6, 1)
         Next i6
-        resultat6 = motlettre6
-        Return resultat6
+        Return motlettre6
     End Function
 
 
